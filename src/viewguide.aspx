@@ -1,4 +1,4 @@
-<%@ page language="VB" autoeventwireup="false" CodeFile="viewguide.aspx.vb" Inherits="passwords_shared_viewguide" ViewStateEncryptionMode="Always"%>
+<%@ page language="VB" autoeventwireup="false" CodeBehind="viewguide.aspx.vb" Inherits="passwords_shared_viewguide" ViewStateEncryptionMode="Always"%>
 
 <!DOCTYPE html>
 
