@@ -28,8 +28,8 @@ Partial Public Class passwords_shared_viewguide
 
     Sub PopulateFields()
         Dim _PasswordLists As DataTable = New DataTable
-        Dim _PasswordListXML As String() = {CStr(Session("PasswordListID"))}
-        _PasswordLists = PasswordList.QueryPasswordLists(_PasswordListXML)
+        Dim _PasswordListIDs As String() = {CStr(Session("PasswordListID"))}
+        _PasswordLists = PasswordList.QueryPasswordLists(_PasswordListIDs)
 
         If _PasswordLists.Rows.Count = 0 Then
             System.Web.HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + _
