@@ -27,13 +27,12 @@ Partial Public Class passwords_shared_viewguide
     End Sub
 
     Sub PopulateFields()
-        Dim _PasswordLists As DataTable = New DataTable
         Dim _PasswordListIDs As String() = {CStr(Session("PasswordListID"))}
-        _PasswordLists = PasswordList.QueryPasswordLists(_PasswordListIDs)
+        Dim _PasswordLists As DataTable = PasswordList.QueryPasswordLists(_PasswordListIDs)
 
         If _PasswordLists.Rows.Count = 0 Then
             System.Web.HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + _
-                System.Reflection.MethodBase.GetCurrentMethod().Name.ToString()
+                System.Reflection.MethodBase.GetCurrentMethod().Name
             ' Passing False leaves the response running instead of aborting the thread, so
             ' execution falls through to the Dispose call below. FunctionCall is stored first so
             ' the error page can report where the record went missing.
